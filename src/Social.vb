@@ -1,0 +1,75 @@
+Public Class Social
+
+    ''' <summary>
+    ''' Assigning each Text here raises TextChanged, which writes the value just read back into the
+    ''' same setting, so loading leaves the settings unchanged.
+    ''' </summary>
+    Private Sub Social_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Me.FaceBookText.Text = My.Settings.Facebook
+        Me.TwitterText.Text = My.Settings.Twitter
+        Me.BeboText.Text = My.Settings.GooglePlus
+        Me.GooglePlusText.Text = My.Settings.YouTube
+        Me.TumblrText.Text = My.Settings.MySpace
+        Me.MySpaceText.Text = My.Settings.Bebo
+        Me.YoutubeText.Text = My.Settings.Tumblr
+
+    End Sub
+
+    ''' <summary>
+    ''' Each edit goes straight into the in-memory settings; closing without Save does not roll
+    ''' these changes back.
+    ''' </summary>
+    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FaceBookText.TextChanged
+        My.Settings.Facebook = Me.FaceBookText.Text
+    End Sub
+
+    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TwitterText.TextChanged
+        My.Settings.Twitter = Me.TwitterText.Text
+    End Sub
+
+    Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeboText.TextChanged
+        My.Settings.GooglePlus = Me.BeboText.Text
+    End Sub
+
+    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GooglePlusText.TextChanged
+        My.Settings.YouTube = Me.GooglePlusText.Text
+    End Sub
+
+    Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TumblrText.TextChanged
+        My.Settings.MySpace = Me.TumblrText.Text
+    End Sub
+
+    Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MySpaceText.TextChanged
+        My.Settings.Bebo = Me.MySpaceText.Text
+    End Sub
+
+    Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YoutubeText.TextChanged
+        My.Settings.Tumblr = Me.YoutubeText.Text
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Save runs before Close so the edits are written out before the form goes away.
+        My.Settings.Save()
+        Me.Close()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+
+        Dim message As String
+        Dim myValue As MsgBoxResult
+
+        message = "Are you sure you want to exit?"
+
+        ' Only Yes closes; No leaves the form open with its edits in place.
+        myValue = MsgBox(message, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "SyreLix")
+
+        If myValue = MsgBoxResult.Yes Then
+
+            Me.Close()
+        Else
+            Me.Show()
+        End If
+
+    End Sub
+End Class
