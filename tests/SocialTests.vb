@@ -47,9 +47,9 @@ Public Class SocialTests
         CType(Box(form, "Button1"), Button).PerformClick()
         Assert.True(form.IsDisposed)
 
-        Dim config = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", SearchOption.AllDirectories).OrderBy(Function(f) File.GetLastWriteTimeUtc(f)).Last()
-        Assert.Contains("facebook.example/saved", File.ReadAllText(config))
-        Assert.Contains("youtube.example/saved", File.ReadAllText(config))
+        Dim config = File.ReadAllText(Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", SearchOption.AllDirectories).OrderBy(Function(f) File.GetLastWriteTimeUtc(f)).Last())
+        Assert.Contains("facebook.example/saved", config)
+        Assert.Contains("youtube.example/saved", config)
 
         Dim again As New Social()
         again.Show()
