@@ -20,31 +20,31 @@ Public Class Social
     ''' Each edit goes straight into the in-memory settings; closing without Save does not roll
     ''' these changes back.
     ''' </summary>
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FaceBookText.TextChanged
+    Private Sub FaceBookText_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FaceBookText.TextChanged
         My.Settings.Facebook = Me.FaceBookText.Text
     End Sub
 
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TwitterText.TextChanged
+    Private Sub TwitterText_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TwitterText.TextChanged
         My.Settings.Twitter = Me.TwitterText.Text
     End Sub
 
-    Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeboText.TextChanged
+    Private Sub BeboText_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeboText.TextChanged
         My.Settings.GooglePlus = Me.BeboText.Text
     End Sub
 
-    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GooglePlusText.TextChanged
+    Private Sub GooglePlusText_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GooglePlusText.TextChanged
         My.Settings.YouTube = Me.GooglePlusText.Text
     End Sub
 
-    Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TumblrText.TextChanged
+    Private Sub TumblrText_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TumblrText.TextChanged
         My.Settings.MySpace = Me.TumblrText.Text
     End Sub
 
-    Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MySpaceText.TextChanged
+    Private Sub MySpaceText_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MySpaceText.TextChanged
         My.Settings.Bebo = Me.MySpaceText.Text
     End Sub
 
-    Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YoutubeText.TextChanged
+    Private Sub YoutubeText_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YoutubeText.TextChanged
         My.Settings.Tumblr = Me.YoutubeText.Text
     End Sub
 
