@@ -48,13 +48,13 @@ Public Class Social
         My.Settings.Tumblr = Me.YoutubeText.Text
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         ' Save runs before Close so the edits are written out before the form goes away.
         My.Settings.Save()
         Me.Close()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub CloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
 
         Dim message As String
         Dim myValue As MsgBoxResult

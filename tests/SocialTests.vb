@@ -44,7 +44,7 @@ Public Class SocialTests
         form.Show()
         Box(form, "FaceBookText").Text = "facebook.example/saved"
         Box(form, "YoutubeText").Text = "youtube.example/saved"
-        CType(Box(form, "Button1"), Button).PerformClick()
+        CType(Box(form, "SaveButton"), Button).PerformClick()
         Assert.True(form.IsDisposed)
 
         Dim config = File.ReadAllText(Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", SearchOption.AllDirectories).OrderBy(Function(f) File.GetLastWriteTimeUtc(f)).Last())
@@ -66,13 +66,13 @@ Public Class SocialTests
         Dim question As String = Nothing
 
         Answer("No", Sub(text) question = text)
-        CType(Box(form, "Button2"), Button).PerformClick()
+        CType(Box(form, "CloseButton"), Button).PerformClick()
         Assert.Equal("Are you sure you want to exit?", question)
         Assert.True(form.Visible)
         Assert.Equal("twitter.example/kept", Box(form, "TwitterText").Text)
 
         Answer("Yes", Sub(text) question = text)
-        CType(Box(form, "Button2"), Button).PerformClick()
+        CType(Box(form, "CloseButton"), Button).PerformClick()
         Assert.True(form.IsDisposed)
     End Sub
 End Class
