@@ -56,15 +56,8 @@ Public Class Social
 
     Private Sub CloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
 
-        Dim message As String
-        Dim myValue As MsgBoxResult
-
-        message = "Are you sure you want to exit?"
-
         ' Only Yes closes; No leaves the form open with its edits in place.
-        myValue = MsgBox(message, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "SyreLix")
-
-        If myValue = MsgBoxResult.Yes Then
+        If MsgBox("Are you sure you want to exit?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "SyreLix") = MsgBoxResult.Yes Then
 
             Me.Close()
         Else
